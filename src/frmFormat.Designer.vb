@@ -94,7 +94,6 @@ Partial Class frmFormat
         Me.cboAllocation.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboAllocation.Enabled = False
         Me.cboAllocation.FormattingEnabled = True
-        Me.cboAllocation.Items.AddRange(New Object() {"Default allocation size"})
         Me.cboAllocation.Location = New System.Drawing.Point(8, 120)
         Me.cboAllocation.Name = "cboAllocation"
         Me.cboAllocation.Size = New System.Drawing.Size(232, 21)

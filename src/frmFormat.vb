@@ -6,7 +6,6 @@ Public Class frmFormat
     Private Sub Form_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         frmMain.Visible = True
         Me.Visible = False
-        ' This also removes the designer's "Default allocation size" entry.
         cboAllocation.Items.Clear()
         cboCapacity.Items.Clear()
         cboFileSystem.Items.Clear()

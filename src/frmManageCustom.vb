@@ -48,9 +48,9 @@ Public Class frmManageCustom
         index = cboCustomIcon.SelectedIndex
         ' An index of -1 means nothing is selected.
         If index < 0 Then Return
-        ' Entries 0 through 30 are the built-in icons, matched by position to frmMain.iconList, so
-        ' only entries from index 31 onward can be removed.
-        If index >= 0 And index <= 30 Then
+        ' Entries 0 through 28 are the built-in icons, matched by position to frmMain.iconList, so
+        ' only entries from index 29 onward can be removed.
+        If index >= 0 And index <= 28 Then
             MsgBox("You cannot delete this.", MsgBoxStyle.Information, "Error")
             Return
         Else
@@ -58,19 +58,19 @@ Public Class frmManageCustom
             picPreview.Image = Nothing
         End If
     End Sub
-    'Checks to see which index is selected. If the index is 30 or below, then it selects the icon
-    'from the iconList. If it is above 30, it will use the path provided by the custom .ini.
+    'Checks to see which index is selected. If the index is 28 or below, then it selects the icon
+    'from the iconList. If it is above 28, it will use the path provided by the custom .ini.
     Private Sub cboCustomIcon_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboCustomIcon.SelectedIndexChanged
         Try
             Dim index As Integer
             Dim path As String
             index = cboCustomIcon.SelectedIndex
             path = cboCustomIcon.Text
-            ' Positions up to 30 take the image from frmMain.iconList by index. Later entries hold
-            ' a file path, which is read from the item's text.
-            If index <= 30 Then
+            ' Positions 0 to 28 take the image from frmMain.iconList by index. Later entries hold
+            ' a file path, which is read from the item's text. An index of -1 means nothing is selected.
+            If index >= 0 And index <= 28 Then
                 picPreview.Image = frmMain.iconList.Images(index)
-            ElseIf index > 30 Then
+            ElseIf index > 28 Then
                 picPreview.ImageLocation = path
             End If
         Catch ex As Exception
