@@ -150,7 +150,7 @@ Partial Class frmPreFormat
         '
         Me.cboAllocation.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboAllocation.FormattingEnabled = True
-        Me.cboAllocation.Items.AddRange(New Object() {"Default allocation size", "512 bytes", "1024 bytes", "2046 bytes", "4096 bytes", "8192 bytes", "16 kilobytes", "32 kilobytes", "64 kilobytes"})
+        Me.cboAllocation.Items.AddRange(New Object() {"Default allocation size", "512 bytes", "1024 bytes", "2048 bytes", "4096 bytes", "8192 bytes", "16 kilobytes", "32 kilobytes", "64 kilobytes"})
         Me.cboAllocation.Location = New System.Drawing.Point(120, 104)
         Me.cboAllocation.Name = "cboAllocation"
         Me.cboAllocation.Size = New System.Drawing.Size(152, 21)

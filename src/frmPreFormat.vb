@@ -90,8 +90,10 @@ Public Class frmPreFormat
         frmFormat.cboFileSystem.SelectedIndex = 0
         frmFormat.cboAllocation.SelectedIndex = 0
 
-        ' The text converts implicitly to the bar value, and MaxLength 2 keeps it to two digits.
-        frmFormat.progBar.Value = var_txtProgressMade
+        ' Text that is empty or not all digits leaves the bar at 0, and MaxLength 2 keeps it to two digits.
+        Dim progressMade As Integer
+        Integer.TryParse(var_txtProgressMade, Globalization.NumberStyles.None, Nothing, progressMade)
+        frmFormat.progBar.Value = progressMade
         frmFormat.Visible = True
         Me.Visible = False
 

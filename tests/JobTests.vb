@@ -124,6 +124,12 @@ Public Class JobTests
             Assert.Empty(.frmFormat.cboAllocation.Items)
             Assert.Empty(.frmFormat.cboFileSystem.Items)
 
+            ' An empty progress box leaves the bar at 0.
+            .frmPreFormat.txtProgressMade.Text = ""
+            .frmPreFormat.btnCreateFormat.PerformClick()
+            Assert.Equal(0, .frmFormat.progBar.Value)
+            .frmFormat.btnCancel.PerformClick()
+
             .frmPreFormat.btnClose.PerformClick()
             Assert.True(.frmMain.Visible)
             Assert.False(.frmPreFormat.Visible)
