@@ -73,18 +73,11 @@ Public Class frmPreFormat
     End Sub
 
     Private Sub btnCreateFormat_Click(sender As Object, e As EventArgs) Handles btnCreateFormat.Click
-        Dim var_cboDrive = cboDrive.SelectedItem
-        Dim var_cboCapacity = cboCapacity.SelectedItem
-        Dim var_cboFileSystem = cboFileSystem.SelectedItem
-        Dim var_cboAllocation = cboAllocation.SelectedItem
-        Dim var_txtVolumeLabel = txtVolumeLabel.Text
-        Dim var_txtProgressMade = txtProgressMade.Text
-
-        frmFormat.Text = "Formatting " & var_cboDrive
-        frmFormat.cboCapacity.Items.Add(var_cboCapacity)
-        frmFormat.cboFileSystem.Items.Add(var_cboFileSystem)
-        frmFormat.cboAllocation.Items.Add(var_cboAllocation)
-        frmFormat.txtVolumeLabel.Text = var_txtVolumeLabel
+        frmFormat.Text = "Formatting " & cboDrive.SelectedItem
+        frmFormat.cboCapacity.Items.Add(cboCapacity.SelectedItem)
+        frmFormat.cboFileSystem.Items.Add(cboFileSystem.SelectedItem)
+        frmFormat.cboAllocation.Items.Add(cboAllocation.SelectedItem)
+        frmFormat.txtVolumeLabel.Text = txtVolumeLabel.Text
 
         frmFormat.cboCapacity.SelectedIndex = 0
         frmFormat.cboFileSystem.SelectedIndex = 0
@@ -92,7 +85,7 @@ Public Class frmPreFormat
 
         ' Text that is empty or not all digits leaves the bar at 0, and MaxLength 2 keeps it to two digits.
         Dim progressMade As Integer
-        Integer.TryParse(var_txtProgressMade, Globalization.NumberStyles.None, Nothing, progressMade)
+        Integer.TryParse(txtProgressMade.Text, Globalization.NumberStyles.None, Nothing, progressMade)
         frmFormat.progBar.Value = progressMade
         frmFormat.Visible = True
         Me.Visible = False
