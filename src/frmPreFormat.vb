@@ -10,12 +10,12 @@ Public Class frmPreFormat
 
     Private Sub frmPreFormat_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim disk As IO.DriveInfo
-        Dim setCapacity
+        Dim capacity
         ' Only ready fixed and removable drives are listed. Each one adds exactly one drive entry
         ' and one capacity entry, so the two lists share indexes.
-        Dim sizeOfDrives As IO.DriveInfo() = IO.DriveInfo.GetDrives()
+        Dim drives As IO.DriveInfo() = IO.DriveInfo.GetDrives()
 
-        For Each disk In sizeOfDrives
+        For Each disk In drives
             If disk.DriveType = IO.DriveType.Fixed And disk.IsReady = True Then
                 If disk.VolumeLabel = "" Then
                     cboDrive.Items.Add("Local Disk (" & disk.Name & ")")
@@ -26,16 +26,16 @@ Public Class frmPreFormat
                 ' Thresholds are 1024^4 and 1024^3 bytes. For example, 500,107,862,016 bytes is
                 ' 465.76 GiB, which rounds to 466 and is shown as "465GB".
                 If disk.TotalSize >= 1099511627776 Then
-                    setCapacity = FormatNumber(disk.TotalSize / 1024 / 1024 / 1024 / 1024, 2)
+                    capacity = FormatNumber(disk.TotalSize / 1024 / 1024 / 1024 / 1024, 2)
                     ' Terabyte values keep two decimals and drop 0.01, so 1.82 is shown as
                     ' "1.81TB".
-                    cboCapacity.Items.Add(setCapacity - 0.01 & "TB")
+                    cboCapacity.Items.Add(capacity - 0.01 & "TB")
                 ElseIf disk.TotalSize >= 1073741824 And disk.TotalSize < 1099511627776 Then
-                    setCapacity = FormatNumber(disk.TotalSize / 1024 / 1024 / 1024, 0)
-                    cboCapacity.Items.Add(setCapacity - 1 & "GB")
+                    capacity = FormatNumber(disk.TotalSize / 1024 / 1024 / 1024, 0)
+                    cboCapacity.Items.Add(capacity - 1 & "GB")
                 ElseIf disk.TotalSize < 1073741824 Then
-                    setCapacity = FormatNumber(disk.TotalSize / 1024 / 1024, 0)
-                    cboCapacity.Items.Add(setCapacity - 1 & "MB")
+                    capacity = FormatNumber(disk.TotalSize / 1024 / 1024, 0)
+                    cboCapacity.Items.Add(capacity - 1 & "MB")
                 End If
             End If
 
@@ -47,14 +47,14 @@ Public Class frmPreFormat
                 End If
 
                 If disk.TotalSize >= 1099511627776 Then
-                    setCapacity = FormatNumber(disk.TotalSize / 1024 / 1024 / 1024 / 1024, 2)
-                    cboCapacity.Items.Add(setCapacity - 0.01 & "TB")
+                    capacity = FormatNumber(disk.TotalSize / 1024 / 1024 / 1024 / 1024, 2)
+                    cboCapacity.Items.Add(capacity - 0.01 & "TB")
                 ElseIf disk.TotalSize >= 1073741824 And disk.TotalSize < 1099511627776 Then
-                    setCapacity = FormatNumber(disk.TotalSize / 1024 / 1024 / 1024, 0)
-                    cboCapacity.Items.Add(setCapacity - 1 & "GB")
+                    capacity = FormatNumber(disk.TotalSize / 1024 / 1024 / 1024, 0)
+                    cboCapacity.Items.Add(capacity - 1 & "GB")
                 ElseIf disk.TotalSize < 1073741824 Then
-                    setCapacity = FormatNumber(disk.TotalSize / 1024 / 1024, 0)
-                    cboCapacity.Items.Add(setCapacity - 1 & "MB")
+                    capacity = FormatNumber(disk.TotalSize / 1024 / 1024, 0)
+                    cboCapacity.Items.Add(capacity - 1 & "MB")
                 End If
             End If
         Next
