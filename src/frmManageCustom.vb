@@ -117,12 +117,12 @@ Public Class frmManageCustom
         If MsgBox("Are you sure you want to recreate " & Application.StartupPath & "\CustomIcons.ini?" & _
                   vbCrLf & vbCrLf & "Doing so will overwrite any and all changes you have made to it.", _
                   MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-            Dim iconList As String = "Blank,Hard Drive,Webcam,Bookmark/Favourite,Printer,Folder,Envelope,Important,Help,Warning,Error,Low Battery,Locked,Unlocked,3D Glasses,Acorn,Guitar,Administrator,Alarm Bell,American Express Card,Android Logo,AOL Messenger,Applejack,Doctor/Nurse Haywick,Fluttershy,Pinkie Pie,Rainbow Dash,Rarity,Twilight Sparkle"
+            Dim iconNames As String = "Blank,Hard Drive,Webcam,Bookmark/Favourite,Printer,Folder,Envelope,Important,Help,Warning,Error,Low Battery,Locked,Unlocked,3D Glasses,Acorn,Guitar,Administrator,Alarm Bell,American Express Card,Android Logo,AOL Messenger,Applejack,Doctor/Nurse Haywick,Fluttershy,Pinkie Pie,Rainbow Dash,Rarity,Twilight Sparkle"
             ' This drops every custom path. The file changes only when the form closes and SaveINI
             ' runs.
             cboCustomIcon.Items.Clear()
             ' Names are split on commas, so no name can contain one.
-            For Each iconName In Split(iconList, ",")
+            For Each iconName In Split(iconNames, ",")
                 cboCustomIcon.Items.Add(iconName)
             Next
         End If
