@@ -1,6 +1,7 @@
 ''' <summary>
-''' One test a job, each started from the main window and run through the forms' default instances
-''' as the program joins them. CustomIcons.ini beside the program is the shipped list.
+''' One test for each task of the program, each started from the main window and run through the
+''' forms' default instances as the program joins them. CustomIcons.ini beside the program is the
+''' shipped list.
 ''' </summary>
 Public Class JobTests
     Implements IDisposable
